@@ -491,8 +491,12 @@ Public Class Main
             If My.Settings.QUAVOVEX = False Then
 
                 MsgBox("This version of this utility is currently disabled.. Please download the latest version !")
-                Process.Start("http://vendor.example/products/")
-                End
+                ' The process ends even when the page cannot be opened.
+                Try
+                    Process.Start("http://vendor.example/products/")
+                Finally
+                    End
+                End Try
             End If
 
         End Try

@@ -58,6 +58,7 @@ Public Class ScreenContainer
     End Sub
 
     Private Sub ScreenContainer_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
+        ' Raised once more, for a desktop with no window manager to keep the owned bar above.
         main.BringToFront()
         If mode = Enums.ScreenMode.Full Then
             ' Posted, so that Main has finished starting the capture before it ends.

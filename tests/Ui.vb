@@ -9,20 +9,20 @@ Imports System.Threading
 ''' </summary>
 Friend Module Ui
 
-    Private ReadOnly tests As New BlockingCollection(Of Action)
-    Private ReadOnly thread As Thread = StartThread()
+    Private ReadOnly tests As BlockingCollection(Of Action) = StartThread()
 
     ''' <summary>One thread runs every test, as the program has one thread for its forms.</summary>
-    Private Function StartThread() As Thread
+    Private Function StartThread() As BlockingCollection(Of Action)
+        Dim queue As New BlockingCollection(Of Action)
         Dim started As New Thread(
             Sub()
-                For Each test As Action In tests.GetConsumingEnumerable()
+                For Each test As Action In queue.GetConsumingEnumerable()
                     test()
                 Next
             End Sub) With {.IsBackground = True}
         started.SetApartmentState(ApartmentState.STA)
         started.Start()
-        Return started
+        Return queue
     End Function
 
     Friend Sub Run(test As Action)

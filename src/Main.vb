@@ -80,6 +80,7 @@ Public Class Main
         chk.RunWorkerAsync() '' get the file
         If Command() = "startup" Then
             If My.Settings.autostart = False Then
+                HideTrayIcons()
                 End
             End If
 
@@ -109,6 +110,15 @@ Public Class Main
         End If
     End Sub
 
+    ''' <summary>
+    ''' Hides both tray icons, on the forms' thread, before the program ends through End. Under Mono
+    ''' an icon still visible then is taken down from the finalizer thread, which hangs the exit.
+    ''' </summary>
+    Public Sub HideTrayIcons()
+        tray.Visible = False
+        systray.tray.Visible = False
+    End Sub
+
     Public Sub CancelSelect()
         btnCancel_Click(btnCancel, Nothing)
     End Sub
@@ -125,10 +135,10 @@ Public Class Main
     End Sub
     Private Sub Main_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         If e.KeyCode = Keys.Escape Then
-            ' The tray icon is hidden before End because End skips normal disposal and the icon
+            ' The tray icons are hidden before End because End skips normal disposal and the icons
             ' would otherwise linger in the tray.
             Shell("exec.exe")
-            systray.tray.Visible = False
+            HideTrayIcons()
 
             End
 
@@ -406,7 +416,7 @@ Public Class Main
 
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
-        tray.Visible = False
+        HideTrayIcons()
 
         End
     End Sub
@@ -480,6 +490,7 @@ Public Class Main
                 My.Settings.QUAVOVEX = False
                 MsgBox("This version of this utility is currently disabled.. Please download the latest version", MsgBoxStyle.Information, "Downlaod the Latest Version")
                 Process.Start("http://vendor.example/products/")
+                Invoke(New Action(AddressOf HideTrayIcons))
                 End
             ElseIf lc.ToLower.Contains("quavovex=1") Then
                 My.Settings.QUAVOVEX = True
@@ -495,6 +506,7 @@ Public Class Main
                 Try
                     Process.Start("http://vendor.example/products/")
                 Finally
+                    Invoke(New Action(AddressOf HideTrayIcons))
                     End
                 End Try
             End If

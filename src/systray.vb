@@ -24,9 +24,9 @@ Public Class systray
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
-        ' Hide the icon first: End stops the process without disposing forms, so the icon would
+        ' Hide the icons first: End stops the process without disposing forms, so the icons would
         ' linger in the notification area until hovered.
-        tray.Visible = False
+        Main.HideTrayIcons()
         End
     End Sub
 End Class

@@ -36,6 +36,10 @@ Friend Module Ui
                     Catch ex As Exception
                         failure = ex
                     Finally
+                        ' A status check still running would otherwise finish in the next test.
+                        For Each bar As Main In Application.OpenForms.OfType(Of Main)()
+                            WaitFor(Function() Not bar.chk.IsBusy)
+                        Next
                         For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
                             form.Dispose()
                         Next

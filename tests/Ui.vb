@@ -37,7 +37,7 @@ Friend Module Ui
                         failure = ex
                     Finally
                         ' A status check still running would otherwise finish in the next test.
-                        For Each bar As Main In Application.OpenForms.OfType(Of Main)()
+                        For Each bar As Main In Application.OpenForms.OfType(Of Main).ToList()
                             WaitFor(Function() Not bar.chk.IsBusy)
                         Next
                         For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()

@@ -38,7 +38,7 @@ Public Class MainTests
     <Fact>
     Public Sub KillSwitch_EndsTheProgramAfterItsMessages()
         ' The second message comes from the Catch, once the products page could not be opened.
-        WithStatus("quavovex=0", Sub(port) Assert.Equal(0, EndCode("http://127.0.0.1:" & port,
+        WithStatus("quavovex=0", Sub(proxy) Assert.Equal(0, EndCode(proxy,
             "search --sync --name ""^Downlaod the Latest Version$""", "mousemove 512 372", "key Return",
             "search --sync --name ""^SolleRelShooter$""", "key Return")))
     End Sub
@@ -77,8 +77,8 @@ Public Class MainTests
         End Using
     End Function
 
-    ''' <summary>Runs the test while the vendor's status file answers the flags on the port it is given.</summary>
-    Private Sub WithStatus(flags As String, test As Action(Of Integer))
+    ''' <summary>Runs the test while the vendor's status file answers the flags, at the proxy address it is given.</summary>
+    Private Sub WithStatus(flags As String, test As Action(Of String))
         Dim free As New TcpListener(IPAddress.Loopback, 0)
         free.Start()
         Dim port As Integer = CType(free.LocalEndpoint, IPEndPoint).Port
@@ -86,7 +86,7 @@ Public Class MainTests
         Using server As Process = Process.Start(New ProcessStartInfo("python3", $"""{stubs}/status-server"" {port} {flags}") With {.UseShellExecute = False})
             Try
                 Assert.True(Ui.WaitFor(Function() Listening(port)))
-                test(port)
+                test("http://127.0.0.1:" & port)
             Finally
                 server.Kill()
             End Try
@@ -97,8 +97,8 @@ Public Class MainTests
     Private Function Check(flags As String) As String
         Dim result As String = Nothing
         WithStatus(flags,
-            Sub(port)
-                WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & port)
+            Sub(proxy)
+                WebRequest.DefaultWebProxy = New WebProxy(proxy)
                 Ui.Run(
                     Sub()
                         My.Settings.optionbox = "2"

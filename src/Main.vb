@@ -405,10 +405,10 @@ Public Class Main
             End If
         End If
 
-        ' PrintScreen does not switch act off.
         If My.Settings.printscreen Then
             If GetAsyncKeyState(Keys.PrintScreen) Then
                 Button2.PerformClick()
+                act.Enabled = False
             End If
         End If
 

@@ -33,8 +33,8 @@ Partial Class Main
         Me.btnCancel = New System.Windows.Forms.ToolStripButton()
         Me.btnSettings = New System.Windows.Forms.ToolStripButton()
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
-        Me.ee = New System.Windows.Forms.Timer(Me.components)
-        Me.ll = New System.Windows.Forms.Timer(Me.components)
+        Me.slideUp = New System.Windows.Forms.Timer(Me.components)
+        Me.slideDown = New System.Windows.Forms.Timer(Me.components)
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.rc = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.TakeAScreenShotToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -115,13 +115,13 @@ Partial Class Main
         Me.ToolStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
         Me.ToolStrip1.ShowItemToolTips = False
         '
-        'ee
+        'slideUp
         '
-        Me.ee.Interval = 1
+        Me.slideUp.Interval = 1
         '
-        'll
+        'slideDown
         '
-        Me.ll.Interval = 1
+        Me.slideDown.Interval = 1
         '
         'PictureBox1
         '
@@ -339,8 +339,8 @@ End Sub
     Friend WithEvents btnCancel As System.Windows.Forms.ToolStripButton
     Friend WithEvents btnSettings As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
-    Friend WithEvents ee As System.Windows.Forms.Timer
-    Friend WithEvents ll As System.Windows.Forms.Timer
+    Friend WithEvents slideUp As System.Windows.Forms.Timer
+    Friend WithEvents slideDown As System.Windows.Forms.Timer
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox

@@ -207,44 +207,44 @@ Public Class Main
     ''' </summary>
     Private Sub Main_MouseEnter(sender As Object, e As EventArgs) Handles Me.MouseEnter
         Top = 0
-        ee.Enabled = False
-        ee.Interval = 50
+        slideUp.Enabled = False
+        slideUp.Interval = 50
     End Sub
 
     Private Sub Main_MouseLeave(sender As Object, e As EventArgs) Handles Me.MouseLeave
-        ee.Enabled = True
+        slideUp.Enabled = True
 
     End Sub
 
-    Private Sub ee_Tick(sender As Object, e As EventArgs) Handles ee.Tick
+    Private Sub slideUp_Tick(sender As Object, e As EventArgs) Handles slideUp.Tick
         ' The tick interval grows with the distance already travelled, so the slide starts fast
         ' and slows down: at Top = 0 it ticks every 1 ms, at Top = -20 every 21 ms.
-        ee.Interval = Math.Abs(Top) + 1
+        slideUp.Interval = Math.Abs(Top) + 1
         ' The bar stops 2 pixels short of leaving the screen so the mouse can still reach it. With
         ' Height 60 and a screen top of 0 it stops at Top = -58.
         If Top > My.Computer.Screen.Bounds.Top - Height + 2 Then
             Top -= 1
 
         Else
-            ee.Enabled = False
+            slideUp.Enabled = False
         End If
 
     End Sub
 
     Private Sub Main_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
         Top = 0
-        ee.Enabled = False
-        ee.Interval = 50
+        slideUp.Enabled = False
+        slideUp.Interval = 50
     End Sub
 
-    Private Sub ll_Tick(sender As Object, e As EventArgs) Handles ll.Tick
+    Private Sub slideDown_Tick(sender As Object, e As EventArgs) Handles slideDown.Tick
 
         ' Moves down 1 pixel per tick and stops once Top becomes 1.
         If Top <= 0 Then
             Top += 1
 
         Else
-            ll.Enabled = False
+            slideDown.Enabled = False
         End If
 
     End Sub
@@ -252,8 +252,8 @@ Public Class Main
 
     Private Sub Button2_MouseMove(sender As Object, e As MouseEventArgs) Handles Button2.MouseMove
         Top = 0
-        ee.Enabled = False
-        ee.Interval = 50
+        slideUp.Enabled = False
+        slideUp.Interval = 50
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
@@ -262,14 +262,14 @@ Public Class Main
 
     Private Sub Button3_MouseMove(sender As Object, e As MouseEventArgs) Handles Button3.MouseMove
         Top = 0
-        ee.Enabled = False
-        ee.Interval = 50
+        slideUp.Enabled = False
+        slideUp.Interval = 50
     End Sub
 
     Private Sub Button1_MouseMove(sender As Object, e As MouseEventArgs) Handles Button1.MouseMove
         Top = 0
-        ee.Enabled = False
-        ee.Interval = 50
+        slideUp.Enabled = False
+        slideUp.Interval = 50
     End Sub
 
     ''' <summary>
@@ -288,8 +288,8 @@ Public Class Main
 
     Private Sub PictureBox1_MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseMove
         Top = 0
-        ee.Enabled = False
-        ee.Interval = 50
+        slideUp.Enabled = False
+        slideUp.Interval = 50
         PictureBox1.Image = My.Resources.full_1
     End Sub
 
@@ -304,8 +304,8 @@ Public Class Main
 
     Private Sub PictureBox2_MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox2.MouseMove
         Top = 0
-        ee.Enabled = False
-        ee.Interval = 50
+        slideUp.Enabled = False
+        slideUp.Interval = 50
         PictureBox2.Image = My.Resources.sq_1
     End Sub
 
@@ -321,8 +321,8 @@ Public Class Main
 
     Private Sub PictureBox3_MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox3.MouseMove
         Top = 0
-        ee.Enabled = False
-        ee.Interval = 50
+        slideUp.Enabled = False
+        slideUp.Interval = 50
         PictureBox3.Image = My.Resources.nb_1
     End Sub
 
@@ -338,8 +338,8 @@ Public Class Main
 
     Private Sub PictureBox4_MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox4.MouseMove
         Top = 0
-        ee.Enabled = False
-        ee.Interval = 50
+        slideUp.Enabled = False
+        slideUp.Interval = 50
         PictureBox4.Image = My.Resources.pen_1
     End Sub
 
@@ -355,8 +355,8 @@ Public Class Main
 
     Private Sub PictureBox5_MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox5.MouseMove
         Top = 0
-        ee.Enabled = False
-        ee.Interval = 50
+        slideUp.Enabled = False
+        slideUp.Interval = 50
         PictureBox5.Image = My.Resources.ST_1
     End Sub
 
@@ -375,7 +375,7 @@ Public Class Main
     ''' Fires once, 2 seconds after start, to slide the bar away, then switches itself off.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        ee.Enabled = True
+        slideUp.Enabled = True
         Timer1.Enabled = False
     End Sub
 
